@@ -76,6 +76,7 @@ Module SharedMod
     Public Function RemoveCookiesFromOs() As Integer
         ' Counts only files actually deleted; files that cannot be deleted are skipped, and
         ' subfolders are not searched.
+        If Environment.GetFolderPath(Environment.SpecialFolder.Cookies) = "" Then Return 0 ' no cookie folder on this OS
         Return (Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.Cookies)).Count(Function(cf As String) SafeRemoveFile(cf)))
     End Function
 

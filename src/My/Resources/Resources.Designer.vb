@@ -74,6 +74,16 @@ Namespace My.Resources
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
+        Friend ReadOnly Property _3ScreenFUNWW() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("3ScreenFUNWW", resourceCulture)
+                Return CType(obj, System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
         Friend ReadOnly Property _3ScreenMELMEBEX() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("3ScreenMELMEBEX", resourceCulture)
