@@ -3,8 +3,6 @@ Imports System.IO
 Imports System.Reflection
 Imports System.Threading
 
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 ''' <summary>
 ''' Runs the program's windows as the start command does: one UI thread, the browser-engine
 ''' stand-in, the shutdown stand-in first on PATH and the Internet zone key that Windows has.
@@ -74,6 +72,29 @@ Friend Module Host
         Pump(20)
     End Sub
 
+    ''' <summary>
+    ''' Answers the next dialog (an InputBox or a MessageBox) as the user does: types the text,
+    ''' if any, and clicks the button.
+    ''' </summary>
+    Public Sub Answer(button As String, Optional text As String = Nothing)
+        Dim answerer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler answerer.Tick, Sub()
+                                      Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
+                                      If dialog Is Nothing Then Return
+                                      answerer.Dispose()
+                                      If text IsNot Nothing Then dialog.Controls.OfType(Of TextBox)().Single().Text = text
+                                      dialog.Controls.OfType(Of Button)().Single(Function(b) b.Text = button).PerformClick()
+                                  End Sub
+        answerer.Start()
+    End Sub
+
+    ''' <summary>Fun Wide Web, opened and started as its opener does.</summary>
+    Public Function OpenBrowser() As WideOpen
+        SharedMod.ShowWideOpen()
+        Pump(300)
+        Return OpenForms(Of WideOpen)().Single()
+    End Function
+
     ''' <summary>What the managed stand-ins write to standard output while the action runs.</summary>
     Public Function Output(action As Action) As String
         Dim before As TextWriter = Console.Out
@@ -90,16 +111,19 @@ Friend Module Host
     Private Declare Function dup Lib "libc" (fd As Integer) As Integer
     Private Declare Function dup2 Lib "libc" (oldFd As Integer, newFd As Integer) As Integer
 
-    ''' <summary>What the native stand-ins write to standard error while the action runs.</summary>
-    Public Function NativeErrors(action As Action) As String
+    ''' <summary>
+    ''' What native stand-ins and commands write to a file descriptor (1: standard output,
+    ''' 2: standard error) while the action runs.
+    ''' </summary>
+    Public Function NativeOutput(descriptor As Integer, action As Action) As String
         Dim file As String = Path.GetTempFileName()
-        Dim saved As Integer = dup(2)
+        Dim saved As Integer = dup(descriptor)
         Using capture As New FileStream(file, FileMode.Create)
-            dup2(capture.SafeFileHandle.DangerousGetHandle().ToInt32(), 2)
+            dup2(capture.SafeFileHandle.DangerousGetHandle().ToInt32(), descriptor)
             Try
                 action()
             Finally
-                dup2(saved, 2)
+                dup2(saved, descriptor)
             End Try
         End Using
         Return IO.File.ReadAllText(file)
