@@ -120,10 +120,6 @@ Partial Public NotInheritable Class WideOpen
 
         Dim x As Point = GetMouseLoc()
 
-        ' The lines-colour timer compares against this position, so "movement" means a change
-        ' since the last caption tick.
-        lastMousePos = x
-
         ' The caption zone spans the client width and runs from headerHeight above the client top
         ' to 10 px below it, so the title bar stays open while the pointer is on it. With
         ' headerHeight 30, y from -30 to 10 keeps it shown; after 1.5 s outside the zone it is
@@ -174,6 +170,8 @@ Partial Public NotInheritable Class WideOpen
             spGen.BackColor = Color.Black
             spUp.BackColor = spGen.BackColor
         End If
+        ' "Movement" means a change since this timer's last tick.
+        lastMousePos = x
 
     End Sub
 
