@@ -110,6 +110,7 @@ Friend Module Host
 
     Private Declare Function dup Lib "libc" (fd As Integer) As Integer
     Private Declare Function dup2 Lib "libc" (oldFd As Integer, newFd As Integer) As Integer
+    Private Declare Function close Lib "libc" (fd As Integer) As Integer
 
     ''' <summary>
     ''' What native stand-ins and commands write to a file descriptor (1: standard output,
@@ -124,8 +125,11 @@ Friend Module Host
                 action()
             Finally
                 dup2(saved, descriptor)
+                close(saved)
             End Try
         End Using
-        Return IO.File.ReadAllText(file)
+        Dim text As String = IO.File.ReadAllText(file)
+        IO.File.Delete(file)
+        Return text
     End Function
 End Module
