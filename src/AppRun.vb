@@ -72,6 +72,7 @@ Public Module AppRun
             End If
         Catch ex As Exception
         End Try
+        rkAppBrowEmulation.Close()
     End Sub
 
 End Module

@@ -19,8 +19,9 @@ Friend Module Extensions
         iaAttributes.SetColorMatrix(matrix, Imaging.ColorMatrixFlag.[Default], Imaging.ColorAdjustType.Bitmap)
         'draw a resized image
         g.DrawImage(img, New Rectangle(0, 0, bmp.Width, bmp.Height), 0, 0, img.Width, img.Height, GraphicsUnit.Pixel, iaAttributes)
-        'dispose object
+        'dispose objects
         g.Dispose()
+        iaAttributes.Dispose()
         Return bmp
     End Function
 
@@ -28,13 +29,17 @@ Friend Module Extensions
     Public Sub Transparent(ByVal pb As PictureBox, ByVal opacity As Double)
         If pb.Image Is Nothing Then Return
         ' Repeated calls compound: 0.5 applied twice leaves 0.25 of the original alpha.
-        pb.Image = Transparent(pb.Image, opacity)
+        Dim old As Image = pb.Image
+        pb.Image = Transparent(old, opacity)
+        old.Dispose()
     End Sub
 
     <Runtime.CompilerServices.Extension>
     Public Sub BackTransparent(ByVal pb As PictureBox, ByVal opacity As Double)
         If pb.BackgroundImage Is Nothing Then Return
-        pb.BackgroundImage = Transparent(pb.BackgroundImage, opacity)
+        Dim old As Image = pb.BackgroundImage
+        pb.BackgroundImage = Transparent(old, opacity)
+        old.Dispose()
     End Sub
 
     ''' <summary>

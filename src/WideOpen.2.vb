@@ -231,6 +231,9 @@ Partial Public NotInheritable Class WideOpen
     End Sub
     Private Sub PictureBox24_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox24.Click
         Dim strAddress As Object = InputBox("Please type your search term", "What are you searching for?", "")
+        If strAddress = "" Then
+            Exit Sub
+        End If
         Dim speech As Object = CreateObject("sapi.spvoice")
         wbCenter.Hide()
         wbCenter.Navigate("")
@@ -251,6 +254,7 @@ Partial Public NotInheritable Class WideOpen
         Return "http://portal.example/Release/Channels/" & strLink & ".html"
     End Function
     Private Sub pbLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbLeft.Click
+        If lstChannels.Text = "" Then Exit Sub
         ' White marks the pane as open again after a shut click turned its button black.
         pbShutLeft.BackColor = Color.White
         wbCenter.Hide()
@@ -258,12 +262,14 @@ Partial Public NotInheritable Class WideOpen
         wbLeft.Navigate(GetLink)
     End Sub
     Private Sub pbRight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbRight.Click
+        If lstChannels.Text = "" Then Exit Sub
         pbShutRight.BackColor = Color.White
         wbCenter.Hide()
         wbCenter.Navigate("")
         wbRight.Navigate(GetLink)
     End Sub
     Private Sub pbBottom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbBottom.Click
+        If lstChannels.Text = "" Then Exit Sub
         pbShutBottom.BackColor = Color.White
         wbCenter.Hide()
         wbCenter.Navigate("")

@@ -52,7 +52,8 @@ Partial Public NotInheritable Class WideOpen
 
     Private Sub pbFunWideWeb_Click(sender As Object, e As EventArgs) Handles pbFunWideWeb.Click
         volume.Mute(Handle)
-        Dim t As Timers.Timer = New Timers.Timer(30000)
+        ' Elapsed runs on the window's thread, and once.
+        Dim t As Timers.Timer = New Timers.Timer(30000) With {.AutoReset = False, .SynchronizingObject = Me}
         AddHandler t.Elapsed, Sub() volume.Mute(Handle)
         t.Start()
     End Sub
@@ -214,7 +215,7 @@ Partial Public NotInheritable Class WideOpen
 
             value =
                 regKey.GetValue("1400", 0)
-
+            regKey.Close()
 
             ' Any value other than 0 counts as disabled.
             Return value = 0
