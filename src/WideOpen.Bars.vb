@@ -61,11 +61,11 @@ Partial Public NotInheritable Class WideOpen
 
 #Region "TopBarButtons"
 
-    Private Sub btnVolUp_Click(sender As Object, e As EventArgs) Handles pbVolUp.Click
+    Private Sub pbVolUp_Click(sender As Object, e As EventArgs) Handles pbVolUp.Click
         volume.Up(Handle)
     End Sub
 
-    Private Sub btnVolDown_Click(sender As Object, e As EventArgs) Handles pbVolDown.Click
+    Private Sub pbVolDown_Click(sender As Object, e As EventArgs) Handles pbVolDown.Click
         volume.Down(Handle)
     End Sub
 

@@ -5,7 +5,7 @@ Imports Plymouth
 Partial Public NotInheritable Class WideOpen
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub WideOpen_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Item i goes in at index i - 1, so the list reads Channel 1 to Channel 201 in order.
         ' GetLink depends on the "Channel " prefix these items carry.
         For i As Integer = 1 To 201
@@ -81,7 +81,7 @@ Partial Public NotInheritable Class WideOpen
     Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
         wbLeft.ShowPrintDialog()
     End Sub
-    Private Sub PictureBox5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
+    Private Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
         wbRight.ShowPrintDialog()
     End Sub
     Private Sub PictureBox8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox8.Click
@@ -161,7 +161,7 @@ Partial Public NotInheritable Class WideOpen
     ''' <summary>
     ''' CheckedChanged also fires when the button is unchecked, which reloads the same three pages.
     ''' </summary>
-    Private Sub RadioButton3_CheckedChanged_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
+    Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
         wbLeft.Navigate("http://www.portal.example/Release/L1A.html")
         wbRight.Navigate("http://www.portal.example/Release/L2A.html")
         ' The bottom browser is made visible before navigating, so the page is not hidden behind
@@ -181,7 +181,7 @@ Partial Public NotInheritable Class WideOpen
         wbBottom.Refresh()
     End Sub
 
-    Private Sub Button15_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
 
     End Sub
 
@@ -229,7 +229,7 @@ Partial Public NotInheritable Class WideOpen
         wbBottom.Navigate(strAddress)
 
     End Sub
-    Private Sub PictureBox24_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox24.Click
+    Private Sub PictureBox24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox24.Click
         Dim strAddress As Object = InputBox("Please type your search term", "What are you searching for?", "")
         If strAddress = "" Then
             Exit Sub
@@ -278,7 +278,7 @@ Partial Public NotInheritable Class WideOpen
     End Sub
 
 
-    Private Sub WebBrowser4_DocumentCompleted(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles wbCenter.DocumentCompleted
+    Private Sub wbCenter_DocumentCompleted(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles wbCenter.DocumentCompleted
 
     End Sub
 
