@@ -66,7 +66,7 @@ Friend Module Extensions
     End Sub
 
     <Runtime.CompilerServices.Extension()>
-    Public Function SafeRemoveFile(ByVal filename As String) As Object
+    Public Function SafeRemoveFile(ByVal filename As String) As Boolean
         'return false if the file could not be removed
         Try : File.Delete(filename)
             ' File.Delete does not throw for a missing file, so a missing file also returns True.

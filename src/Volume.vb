@@ -10,12 +10,12 @@ Public Class Volume
     ''' The return value is ignored.
     ''' </summary>
     Public Sub Down(ByVal handle As IntPtr)
-        Dim returnValue As IntPtr = SendMessage(handle, WM_APPCOMMAND, &H30292, APPCOMMAND_VOLUME_DOWN * &H10000)
+        SendMessage(handle, WM_APPCOMMAND, &H30292, APPCOMMAND_VOLUME_DOWN * &H10000)
     End Sub
     Public Sub Up(ByVal handle As IntPtr)
-        Dim returnValue As IntPtr = SendMessage(handle, WM_APPCOMMAND, &H30292, APPCOMMAND_VOLUME_UP * &H10000)
+        SendMessage(handle, WM_APPCOMMAND, &H30292, APPCOMMAND_VOLUME_UP * &H10000)
     End Sub
     Public Sub Mute(ByVal handle As IntPtr)
-        Dim returnValue As IntPtr = SendMessage(handle, WM_APPCOMMAND, &H200EB0, APPCOMMAND_VOLUME_MUTE * &H10000)
+        SendMessage(handle, WM_APPCOMMAND, &H200EB0, APPCOMMAND_VOLUME_MUTE * &H10000)
     End Sub
 End Class

@@ -119,13 +119,13 @@ Partial Public NotInheritable Class WideOpen
 
     Private Sub TmrHideCaption_Tick(sender As Object, e As EventArgs) Handles TmrHideCaption.Tick
 
-        Dim x As Point = GetMouseLoc()
+        Dim mousePos As Point = GetMouseLoc()
 
         ' The caption zone spans the client width and runs from headerHeight above the client top
         ' to 10 px below it, so the title bar stays open while the pointer is on it. With
         ' headerHeight 30, y from -30 to 10 keeps it shown; after 1.5 s outside the zone it is
         ' hidden.
-        If x.X >= 0 And x.X <= Me.ClientSize.Width And x.Y >= -headerHeight And x.Y <= 10 Then
+        If mousePos.X >= 0 And mousePos.X <= Me.ClientSize.Width And mousePos.Y >= -headerHeight And mousePos.Y <= 10 Then
 
             lastCaption = Date.Now
 
@@ -155,12 +155,12 @@ Partial Public NotInheritable Class WideOpen
 
     Private Sub TmrLinesColor_Tick(sender As Object, e As EventArgs) Handles TmrLinesColor.Tick
 
-        Dim x As Point = GetMouseLoc()
+        Dim mousePos As Point = GetMouseLoc()
 
         ' More than 3 px on either axis counts as movement. From (100,100) to (104,100) turns the
         ' dividers orange; (102,102) does not.
-        If Math.Abs(x.X - lastMousePos.X) > 3 Or _
-            Math.Abs(x.Y - lastMousePos.Y) > 3 Then
+        If Math.Abs(mousePos.X - lastMousePos.X) > 3 Or _
+            Math.Abs(mousePos.Y - lastMousePos.Y) > 3 Then
 
             spGen.BackColor = Color.DarkOrange
             spUp.BackColor = spGen.BackColor
@@ -172,7 +172,7 @@ Partial Public NotInheritable Class WideOpen
             spUp.BackColor = spGen.BackColor
         End If
         ' "Movement" means a change since this timer's last tick.
-        lastMousePos = x
+        lastMousePos = mousePos
 
     End Sub
 
@@ -236,7 +236,7 @@ Partial Public NotInheritable Class WideOpen
                "Settings\Zones\3", True)
 
 
-        If enable = True Then
+        If enable Then
             '1400 value is 0 if javascript is enabled
             regKey.SetValue _
                 ("1400", "0", RegistryValueKind.DWord)
@@ -256,7 +256,7 @@ Partial Public NotInheritable Class WideOpen
 
     Private Sub pbCookies_Click(sender As Object, e As EventArgs) Handles pbCookies.Click
 
-        Dim cleared = SharedMod.RemoveCookiesFromOs
+        SharedMod.RemoveCookiesFromOs()
 
         ' Each pane's cookies are also cleared through script. The beep then plays in the
         ' background, so it does not block the UI.

@@ -45,16 +45,16 @@ Partial Public NotInheritable Class WideOpen
 
 
         ' All six navigation images share the same 0.3 value.
-        Dim dblValue As Double = 0.3
-        Me.PictureBox17.BackTransparent(dblValue)
-        Me.PictureBox22.BackTransparent(dblValue)
-        Me.PictureBox18.BackTransparent(dblValue)
-        Me.PictureBox21.BackTransparent(dblValue)
-        Me.PictureBox12.BackTransparent(dblValue)
-        Me.PictureBox9.BackTransparent(dblValue)
+        Dim opacity As Double = 0.3
+        Me.PictureBox17.BackTransparent(opacity)
+        Me.PictureBox22.BackTransparent(opacity)
+        Me.PictureBox18.BackTransparent(opacity)
+        Me.PictureBox21.BackTransparent(opacity)
+        Me.PictureBox12.BackTransparent(opacity)
+        Me.PictureBox9.BackTransparent(opacity)
 
         ' Cookies are removed before the three panes load their start pages.
-        Dim lngCookieRef As Integer = RemoveCookiesFromOs()
+        RemoveCookiesFromOs()
         wbLeft.NavigateAndClearCookiesWithJs("Http://www.portal.example/Release/L1A.html")
         wbRight.NavigateAndClearCookiesWithJs("Http://www.portal.example/Release/L2A.html")
         wbCenter.NavigateAndClearCookiesWithJs("http://www.portal.example/Release/WelcomeScreen.html")
@@ -117,17 +117,17 @@ Partial Public NotInheritable Class WideOpen
 
     Private Sub PictureBox17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox17.Click
         ' GoBack returns False when there is no history, so the click then does nothing.
-        Dim g As Boolean = wbLeft.GoBack()
+        wbLeft.GoBack()
     End Sub
 
 
     Private Sub PictureBox21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox21.Click
-        Dim g As Boolean = wbRight.GoForward()
+        wbRight.GoForward()
     End Sub
 
 
     Private Sub PictureBox18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox18.Click
-        Dim g As Boolean = wbRight.GoBack()
+        wbRight.GoBack()
     End Sub
 
     ''' <summary>
@@ -138,14 +138,14 @@ Partial Public NotInheritable Class WideOpen
         wbBottom.GoBack()
     End Sub
     Private Sub PictureBox23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim g As Boolean = wbBottom.GoForward()
+        wbBottom.GoForward()
     End Sub
     Private Sub PictureBox20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
 
     Private Sub PictureBox22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox22.Click
-        Dim g As Boolean = wbLeft.GoForward()
+        wbLeft.GoForward()
 
     End Sub
 
@@ -155,7 +155,7 @@ Partial Public NotInheritable Class WideOpen
     End Sub
 
     Private Sub PictureBox12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox12.Click
-        Dim g As Boolean = wbBottom.GoForward()
+        wbBottom.GoForward()
     End Sub
 
     ''' <summary>
@@ -230,8 +230,8 @@ Partial Public NotInheritable Class WideOpen
 
     End Sub
     Private Sub PictureBox24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox24.Click
-        Dim strAddress As Object = InputBox("Please type your search term", "What are you searching for?", "")
-        If strAddress = "" Then
+        Dim strSearchTerm As String = InputBox("Please type your search term", "What are you searching for?", "")
+        If strSearchTerm = "" Then
             Exit Sub
         End If
         Dim speech As Object = CreateObject("sapi.spvoice")
@@ -239,7 +239,7 @@ Partial Public NotInheritable Class WideOpen
         wbCenter.Navigate("")
         ' The term is escaped so spaces and & stay inside q: "cats & dogs" becomes
         ' "cats%20%26%20dogs".
-        wbLeft.Navigate("www.bing.com/search?q=" + Uri.EscapeDataString(CStr(strAddress)))
+        wbLeft.Navigate("www.bing.com/search?q=" + Uri.EscapeDataString(strSearchTerm))
     End Sub
     Private Sub PictureBox25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox25.Click
         wbCenter.Hide()

@@ -36,10 +36,10 @@ Partial Public NotInheritable Class WideOpen
   Dim captionShown As Boolean = True 'start with showing the header (if Normal mode)
 
   ''' <summary>
-  ''' Boxed into Object, so readers must unbox it back to Rectangle. It is a snapshot of the primary
-  ''' screen taken when the form is built and does not follow later resolution or monitor changes.
+  ''' A snapshot of the primary screen taken when the form is built; it does not follow later
+  ''' resolution or monitor changes.
   ''' </summary>
-  Private ReadOnly _screenBounds As Object = Screen.PrimaryScreen.Bounds
+  Private ReadOnly _screenBounds As Rectangle = Screen.PrimaryScreen.Bounds
   ''' <summary>
   ''' Stays 0 until assigned, so any layout that uses it before then gets a zero-height header.
   ''' </summary>
