@@ -76,8 +76,9 @@ Module SharedMod
     Public Function RemoveCookiesFromOs() As Integer
         ' Counts only files actually deleted; files that cannot be deleted are skipped, and
         ' subfolders are not searched.
-        If Environment.GetFolderPath(Environment.SpecialFolder.Cookies) = "" Then Return 0 ' no cookie folder on this OS
-        Return (Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.Cookies)).Count(Function(cf As String) SafeRemoveFile(cf)))
+        Dim cookieFolder As String = Environment.GetFolderPath(Environment.SpecialFolder.Cookies)
+        If cookieFolder = "" Then Return 0 ' no cookie folder on this OS
+        Return (Directory.GetFiles(cookieFolder).Count(Function(cf As String) SafeRemoveFile(cf)))
     End Function
 
     Public ReadOnly Property AppRegKey() As Microsoft.Win32.RegistryKey
